@@ -1,0 +1,3 @@
+Public Class settings
+
+End Class

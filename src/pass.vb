@@ -8,7 +8,8 @@ Public Class pass
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" Then
             If TextBox2.Text = TextBox1.Text Then
-                My.Settings.pass = TextBox2.Text
+                Dim hash As New Security.Cryptography.Rfc2898DeriveBytes(TextBox2.Text, 16, 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+                My.Settings.pass = Convert.ToBase64String(hash.Salt) & ":" & Convert.ToBase64String(hash.GetBytes(32))
                 My.Settings.first = False
                 Form1.Show()
                 Me.Close()

@@ -39,12 +39,15 @@ Public Class PassTests
                                App.Settings.pass = "kept"
                                shown.Close()
                            End Sub
+        Assert.Equal("en", App.Settings.lan)
+        App.Settings.PropertyValues("lan").SerializedValue = Nothing ' read but never saved, as on a first start
         t.Start()
         App.Application.Run(New String() {})
         Assert.IsType(Of The_padlock.pass)(shown)
         Assert.NotSame(New Form().Icon, shown.Icon)
         App.Settings.Reload()
         Assert.Equal("kept", App.Settings.pass)
+        Assert.Equal("en", App.Settings.lan)
     End Sub
 
     <Fact>
@@ -64,7 +67,8 @@ Public Class PassTests
 
         f.TextBox2.Text = "secret"
         Assert.Equal(0, ClickAndCountMessages(f.Button1))
-        Assert.Equal("secret", App.Settings.pass)
+        Dim saved = App.Settings.pass.Split(":"c) ' salt and PBKDF2 hash, never the password itself
+        Assert.Equal(saved(1), Convert.ToBase64String(New Security.Cryptography.Rfc2898DeriveBytes("secret", Convert.FromBase64String(saved(0)), 100000, Security.Cryptography.HashAlgorithmName.SHA256).GetBytes(32)))
         Assert.False(App.Settings.first)
         Assert.True(f.IsDisposed)
         Assert.True(App.Forms.Form1.Visible)

@@ -14,7 +14,7 @@ Public Class pass
                 Form1.Show()
                 Me.Close()
             ElseIf TextBox2.Text <> TextBox1.Text Then
-                My.Settings.first = "1"
+                My.Settings.first = True
                 If My.Settings.lan = "en" Then
                     MsgBox("The confirm password doesn't match with the new password.", MsgBoxStyle.Information)
                 ElseIf My.Settings.lan = "pt" Then
